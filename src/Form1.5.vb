@@ -679,7 +679,7 @@ Partial Public Class Form1
         Sleep(1000)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Sleep()
         autoRun = -1
         ' -1 marks that no device is open yet.
