@@ -654,7 +654,11 @@ Partial Public Class Form1
             DIOSet.Enabled = True
             IndustryGroupBox.Enabled = True
             Timer_P.Enabled = False
-            hid_CloseDevice(hDevice)
+            If USBRadioButton.Checked Then
+                hid_CloseDevice(hDevice)
+            Else
+                com_CloseDevice(hDevice)
+            End If
             initial.Visible = False
             Timer_P.Enabled = False
             Timer_R.Enabled = False

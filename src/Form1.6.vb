@@ -73,9 +73,9 @@ Partial Public Class Form1
             P7 = 0
             ' Set to -1 so the increment at the end of this tick makes the next step 0.
             autoRun = -1
-            ' The timer is turned back on only for a nonzero handle. After a failed open it stays
-            ' off and the log records the returned value.
-            If hDevice <> 0 Then
+            ' The timer is turned back on only when the open succeeded. After a failed open (-1)
+            ' it stays off and the log records the returned value.
+            If hDevice <> -1 Then
                 Timer_R.Enabled = True
                 My.Computer.FileSystem.WriteAllText(".\error.log", Now & " start" & vbNewLine, True)
             Else
