@@ -120,6 +120,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 6 gives 6 And 2 = 2, which is nonzero, so a White
                     ' button turns Red and 2 is added to P0. inData = 5 gives 0.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -159,6 +160,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 12 gives 12 And 4 = 4, so the bit is set. inData = 8
                     ' gives 0, so a Red button turns White and 4 is taken off P0.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -197,6 +199,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 9 gives 9 And 8 = 8, so the bit is set. A button that
                     ' is already Red stays Red and P0 is left alone.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -235,6 +238,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 48 gives 16, so the bit is set. inData = 32 gives 0.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -272,6 +276,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 96 gives 96 And 32 = 32, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -309,6 +314,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 200 = 128 + 64 + 8 gives 64, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -347,6 +353,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (0 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 128 gives 128, so the bit is set. inData = 127 gives
                     ' 0.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -388,6 +395,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 3 gives 3 And 1 = 1, so Output1Button8 shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -425,6 +433,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 2 gives 2, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -462,6 +471,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 20 = 16 + 4 gives 4, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -500,6 +510,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 7 gives 7 And 8 = 0, so a Red button turns White and
                     ' 8 is taken off P1.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -538,6 +549,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 17 gives 16, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -575,6 +587,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 33 gives 32, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -612,6 +625,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 63 gives 63 And 64 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -649,6 +663,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (1 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 129 gives 128, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -688,6 +703,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 11 gives 1, so Output1Button16 shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -725,6 +741,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 3 gives 3 And 2 = 2, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -762,6 +779,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 251 is 255 minus 4, so 251 And 4 = 0 and the bit is
                     ' clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -800,6 +818,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 10 gives 8, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -838,6 +857,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 240 gives 16, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -875,6 +895,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 31 gives 31 And 32 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -912,6 +933,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 64 gives 64, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -949,6 +971,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (2 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 255 gives 128, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -988,6 +1011,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 254 gives 254 And 1 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1025,6 +1049,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 10 gives 2, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1062,6 +1087,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 5 gives 4, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1099,6 +1125,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 24 gives 8, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1136,6 +1163,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 15 gives 15 And 16 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1173,6 +1201,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 100 = 64 + 32 + 4 gives 32, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1210,6 +1239,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 192 gives 64, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1247,6 +1277,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData) Else lResult = com_GetDigitalByte(hDevice, (3 + TBmobile) Mod 4, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 64 gives 64 And 128 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1287,6 +1318,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 1 gives 1, so Output1Button32 shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1324,6 +1356,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 34 gives 2, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1361,6 +1394,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 3 gives 3 And 4 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1398,6 +1432,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 136 = 128 + 8 gives 8, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1435,6 +1470,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 16 gives 16, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1472,6 +1508,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 224 gives 32, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1509,6 +1546,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 191 is 255 minus 64, so the result is 0 and the bit
                     ' is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -1547,6 +1585,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (4 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 130 gives 128, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1586,6 +1625,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 9 gives 1, so Output1Button40 shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1623,6 +1663,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 6 gives 2, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1660,6 +1701,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 9 gives 9 And 4 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1697,6 +1739,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 72 = 64 + 8 gives 8, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1734,6 +1777,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 18 gives 16, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1771,6 +1815,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 48 gives 32, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1808,6 +1853,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 80 gives 64, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1845,6 +1891,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (5 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 127 gives 127 And 128 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1885,6 +1932,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 5 gives 1, so Output1Button48 shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1922,6 +1970,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 0 gives 0, so every button on this port that is Red
                     ' turns White as it is synced.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -1960,6 +2009,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 4 gives 4, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -1997,6 +2047,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 255 gives 8, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2034,6 +2085,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 47 = 32 + 15 gives 47 And 16 = 0, so the bit is
                     ' clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
@@ -2072,6 +2124,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 32 gives 32, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2109,6 +2162,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 65 gives 64, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2146,6 +2200,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (6 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 192 gives 128, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2185,6 +2240,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 255 gives 1, so Output1Button56 shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2222,6 +2278,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 2 gives 2, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2259,6 +2316,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 11 = 8 + 2 + 1 gives 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2296,6 +2354,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 8 gives 8, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2333,6 +2392,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 31 gives 16, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2370,6 +2430,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 31 gives 31 And 32 = 0, so the bit is clear.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2407,6 +2468,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 127 gives 64, so the bit is set.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))
                     If (inData And Math.Pow(2, changebit Mod 8)) <> 0 Then
@@ -2445,6 +2507,7 @@ Partial Public Class Form1
                     End If
                 ElseIf WorkType = "CorrectType" Then
                     If USBRadioButton.Checked = True Then lResult = hid_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData) Else lResult = com_GetDigitalByte(hDevice, (7 + TBmobile) Mod 8, inData)
+                    If lResult = 0 Then Exit Select
                     ' Read example: inData = 128 gives 128, so the bit is set and Output1Button63
                     ' shows Red.
                     tempresult = inData And (Math.Pow(2, changebit Mod 8))

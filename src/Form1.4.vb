@@ -63,6 +63,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         ' Any nonzero result of the And counts as True, so this test holds exactly
                         ' when the line's bit is set in the byte read back.
@@ -110,6 +111,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO1.BackColor = Color.White Then
@@ -153,6 +155,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO2.BackColor = Color.White Then
@@ -196,6 +199,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO3.BackColor = Color.White Then
@@ -239,6 +243,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO4.BackColor = Color.White Then
@@ -282,6 +287,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO5.BackColor = Color.White Then
@@ -325,6 +331,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO6.BackColor = Color.White Then
@@ -368,6 +375,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 0 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO7.BackColor = Color.White Then
@@ -421,6 +429,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO8.BackColor = Color.White Then
@@ -464,6 +473,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO9.BackColor = Color.White Then
@@ -507,6 +517,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO10.BackColor = Color.White Then
@@ -550,6 +561,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO11.BackColor = Color.White Then
@@ -593,6 +605,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO12.BackColor = Color.White Then
@@ -636,6 +649,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO13.BackColor = Color.White Then
@@ -679,6 +693,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO14.BackColor = Color.White Then
@@ -722,6 +737,7 @@ Partial Public Class Form1
                         Else
                             lResult = com_GetDigitalByte(hDevice, 1 + TBIOChannel, inData)
                         End If
+                        If lResult = False Then Exit Select
                         status = inData And (2 ^ (changebit Mod 8))
                         If (inData And (2 ^ (changebit Mod 8))) Then
                             If DIO15.BackColor = Color.White Then

@@ -46,7 +46,7 @@ Partial Public Class Form1
                     Else
                         lResult = com_GetDigitalByte(hDevice, 0, inData)
                     End If
-                    ' In this case the display is corrected only when the read succeeded.
+                    ' The display is corrected only when the read succeeded.
                     If lResult Then
                         ' For example, changebit 3 with inData = 10 returns 10 And 8 = 8.
                         ReturnResult = inData And 2 ^ (changebit Mod 8)
@@ -97,6 +97,7 @@ Partial Public Class Form1
                     Else
                         lResult = com_GetDigitalByte(hDevice, 0, inData)
                     End If
+                    If lResult = False Then Exit Select
                     ReturnResult = inData And 2 ^ (changebit Mod 8)
                     If (inData And 2 ^ (changebit Mod 8)) <> 0 Then
                         If kit1.BackColor = Color.White Then
@@ -141,6 +142,7 @@ Partial Public Class Form1
                     Else
                         lResult = com_GetDigitalByte(hDevice, 0, inData)
                     End If
+                    If lResult = False Then Exit Select
 
                     ReturnResult = inData And 2 ^ (changebit Mod 8)
                     If (inData And 2 ^ (changebit Mod 8)) <> 0 Then
@@ -184,6 +186,7 @@ Partial Public Class Form1
                     Else
                         lResult = com_GetDigitalByte(hDevice, 0, inData)
                     End If
+                    If lResult = False Then Exit Select
 
                     ReturnResult = inData And 2 ^ (changebit Mod 8)
                     If (inData And 2 ^ (changebit Mod 8)) <> 0 Then

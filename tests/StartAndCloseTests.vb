@@ -42,6 +42,10 @@ Public Class StartAndCloseTests
             Assert.False(p.IsRed("Output1Button1"))
             Assert.True(p.IsRed("Output1Button2"))
             Assert.True(p.IsRed("Output1Button23"))
+            ' A sync whose read fails leaves the output as it stands.
+            File.Delete(p.BoardFile(3, 0))
+            p.Form.Output1_Work(2, "CorrectType")
+            Assert.True(p.IsRed("Output1Button2"))
         End Using
     End Sub
 
