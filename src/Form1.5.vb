@@ -613,8 +613,8 @@ Partial Public Class Form1
         If run.Text = "run" Then
             If DeviceType.SelectedIndex = -1 Then
                 Label1.ForeColor = Color.Red
-                Label1.ForeColor = Color.Black
             Else
+                Label1.ForeColor = Color.Black
                 DevType = DeviceType.SelectedIndex + 1
                 ' The list skips model 15, so the entry at index 14 opens model 16. For example,
                 ' index 14 gives 14 + 1 = 15, which is bumped to 16.
