@@ -87,7 +87,7 @@ Imports System.Drawing
     ''' than a Boolean.
     ''' </summary>
     Private Declare Function hid_setInitial Lib "USBDII.dll" Alias "_hid_setInitial@8" (ByVal hUSB As Integer, ByVal data As UInteger) As UInteger
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
     ''' <summary>
     ''' The serial functions cover only opening, digital byte reads and writes, and closing. The
     ''' analog, init and write calls exist only for USB handles.

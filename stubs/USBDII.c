@@ -140,7 +140,7 @@ int hid_SetInit(int handle, unsigned char b0, unsigned char b1, unsigned char b2
     return board_write(h, values);
 }
 
-void Sleep(long long milliseconds)
+void Sleep(unsigned int milliseconds)
 {
     struct timespec t = { milliseconds / 1000, (milliseconds % 1000) * 1000000L };
     nanosleep(&t, NULL);
