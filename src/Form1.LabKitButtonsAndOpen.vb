@@ -702,7 +702,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoCheckBox.CheckedChanged
+    Private Sub AutoCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoCheckBox.CheckedChanged
         ' Automatic running can only be switched on while a device is open.
         If run.Text = "close" Then
             If AutoCheckBox.Checked Then

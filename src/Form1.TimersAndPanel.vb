@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Reads all eight digital channels every tick with no check on hDevice or on the read results.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_P.Tick
+    Private Sub Timer_P_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_P.Tick
         '*P0D
         Dim P0D0 As Integer
         Dim P0D1 As Integer
@@ -48,7 +48,7 @@ Partial Public Class Form1
     ''' device as lost. It logs the loss, reopens the device after one second, clears P0 to P7 and
     ''' restarts the walk. autoRun wraps from autoRunMax back to 0.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_R.Tick
+    Private Sub Timer_R_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_R.Tick
         '*P0
         IndustryCorrectWork()
         If Not Output1_Work(autoRun, "Reverse") = 1 Then
@@ -93,7 +93,7 @@ Partial Public Class Form1
     ''' Each group of eight is read only while its jumper option is set as input. A failed read
     ''' leaves the LEDs as they were.
     ''' </summary>
-    Private Sub Timer_IO_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_DI.Tick
+    Private Sub Timer_DI_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_DI.Tick
         If hDevice = -1 Then
             Exit Sub
         End If
@@ -543,7 +543,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndustryGroupBox.Enter
+    Private Sub IndustryGroupBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndustryGroupBox.Enter
 
     End Sub
 
@@ -580,7 +580,7 @@ Partial Public Class Form1
     ''' The slider value is the tick period in milliseconds. A Windows Forms timer throws on an
     ''' interval below 1.
     ''' </summary>
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DIOTrackBar.Scroll
+    Private Sub DIOTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DIOTrackBar.Scroll
         Label10.Text = DIOTrackBar.Value & "mS"
         Timer_DO.Interval = DIOTrackBar.Value
     End Sub
