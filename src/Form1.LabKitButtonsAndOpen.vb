@@ -463,7 +463,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Configures the panel for the model just opened. Per model it sets the slider layout
+    ''' Configures the panel for the model just opened. Per model it sets the port offset
     ''' (TBmobile), the last output re-read after opening (CheckLoopMax), the last output used by
     ''' the automatic run (autoRunMax) and the window height. The width always stays 635.
     ''' </summary>
